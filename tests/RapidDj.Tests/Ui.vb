@@ -1,0 +1,151 @@
+Imports System.Linq
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' The tests run on one thread with a message loop, as the program does: the default form instances
+' belong to the thread that made them. Dialogs are answered from timers, as a user would answer them.
+Friend Module Ui
+    Private host As Control
+    Private ReadOnly answers As New List(Of Timer)
+    ' The message or title of each dialog answered
+    Public ReadOnly Seen As New List(Of String)
+    Public ReadOnly Media As String = IO.Path.Combine(IO.Path.GetTempPath(), "rapiddj-tests")
+    Public ReadOnly Database As String = FileIO.SpecialDirectories.CurrentUserApplicationData & "\mediafile.rdj"
+
+    Public ReadOnly Property Main As RapidDj.Mainform
+        Get
+            Return Global.RapidDj.My.MyProject.Forms.Mainform
+        End Get
+    End Property
+
+    Public ReadOnly Property Settings As RapidDj.My.MySettings
+        Get
+            Return RapidDj.My.MySettings.Default
+        End Get
+    End Property
+
+    Public Sub Run(ByVal body As Action)
+        If host Is Nothing Then
+            Dim ready As New Threading.ManualResetEvent(False)
+            Dim thread As New Threading.Thread(Sub()
+                                                   host = New Control
+                                                   host.CreateControl()
+                                                   ready.Set()
+                                                   Application.Run()
+                                               End Sub)
+            thread.SetApartmentState(Threading.ApartmentState.STA)
+            thread.IsBackground = True
+            thread.Start()
+            ready.WaitOne()
+        End If
+        Dim failure As Exception = Nothing
+        host.Invoke(New MethodInvoker(Sub()
+                                          Try
+                                              Seen.Clear()
+                                              body()
+                                          Catch ex As Exception
+                                              failure = ex
+                                          Finally
+                                              For Each t As Timer In answers
+                                                  t.Dispose()
+                                              Next
+                                              answers.Clear()
+                                          End Try
+                                      End Sub))
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ' A new main window, started as the program starts it, with the beta notice answered.
+    Public Sub ShowMain(Optional ByVal database As Boolean = False)
+        If Not database Then IO.File.Delete(Ui.Database)
+        Global.RapidDj.My.MyProject.Forms.Mainform = Nothing
+        Global.RapidDj.My.MyProject.Forms.Setupform = Nothing
+        Answer("Rapid DJ Beta", "OK")
+        Main.Show()
+    End Sub
+
+    ' Queues an answer to the next dialog; answers are given in the order they were queued.
+    Public Sub Answer(ByVal act As Action(Of Form))
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               If answers.IndexOf(t) <> 0 Then Exit Sub
+                               Dim dialog As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                               If dialog Is Nothing Then Exit Sub
+                               t.Stop()
+                               answers.Remove(t)
+                               Dim message As FieldInfo = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                               Seen.Add(If(message Is Nothing, dialog.Text, CStr(message?.GetValue(dialog))))
+                               act(dialog)
+                           End Sub
+        answers.Add(t)
+        t.Start()
+    End Sub
+
+    ' Types text into the dialog's entry box, if given, then clicks the button.
+    Public Sub Answer(ByVal title As String, ByVal button As String, Optional ByVal text As String = Nothing)
+        Answer(Sub(dialog)
+                   If title IsNot Nothing Then Assert.Equal(title, dialog.Text)
+                   If text IsNot Nothing Then Entry(dialog).Text = text
+                   Click(dialog, button)
+               End Sub)
+    End Sub
+
+    Public Function Entry(ByVal dialog As Control) As Control
+        Return All(dialog).First(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle <> ComboBoxStyle.DropDownList))
+    End Function
+
+    Public Sub Click(ByVal dialog As Control, ByVal button As String)
+        All(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
+    End Sub
+
+    Public Function All(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(All(c)))
+    End Function
+
+    Public Sub WaitFor(ByVal done As Func(Of Boolean), Optional ByVal seconds As Double = 10)
+        Dim clock = Diagnostics.Stopwatch.StartNew()
+        While Not done()
+            If clock.Elapsed.TotalSeconds > seconds Then Throw New TimeoutException("The program did not get there in time")
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    ' Writes an MP3 file of silent MPEG-1 Layer III frames (128 kbit/s, 44.1 kHz), with an ID3 tag
+    ' when a title is given.
+    Public Function Mp3(ByVal name As String, ByVal seconds As Integer, Optional ByVal title As String = Nothing, Optional ByVal artist As String = "") As String
+        Dim path As String = IO.Path.Combine(Media, name)
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(path))
+        Dim data As New List(Of Byte)
+        If title IsNot Nothing Then
+            Dim body As New List(Of Byte)
+            For Each frame In {({"TIT2", title}), ({"TPE1", artist})}
+                body.AddRange(Text.Encoding.ASCII.GetBytes(frame(0)))
+                body.AddRange({0, 0, 0, CByte(frame(1).Length + 1), 0, 0, 0})
+                body.AddRange(Text.Encoding.ASCII.GetBytes(frame(1)))
+            Next
+            data.AddRange(Text.Encoding.ASCII.GetBytes("ID3"))
+            data.AddRange({3, 0, 0, 0, 0, 0, CByte(body.Count)})
+            data.AddRange(body)
+        End If
+        For i As Integer = 0 To seconds * 44100 \ 1152
+            data.AddRange({&HFF, &HFB, &H90, 0})
+            data.AddRange(New Byte(412) {})
+        Next
+        IO.File.WriteAllBytes(path, data.ToArray())
+        Return path
+    End Function
+
+    ' Runs Setup from the menu: adds the test media folder and creates the media database.
+    Public Sub MakeDatabase()
+        Answer(Sub(setup)
+                   Answer("File Created", "OK")
+                   Entry(setup).Text = Media
+                   Click(setup, "Add")
+                   Click(setup, "Create Media File")
+                   Click(setup, "OK")
+               End Sub)
+        Main.SetupToolStripMenuItem.PerformClick()
+    End Sub
+End Module
