@@ -519,23 +519,31 @@ Partial Public Class Mainform
         End If
     End Sub
 
-    ' Menu item to reset start time of player 1
+    ' Menu item to reset start time of the player whose cue button was right clicked
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+        Dim cue As Control = Button22
+        If setcuemenu_p1.SourceControl Is Button23 Then cue = Button23
         ' The reset applies only when a start time has been set.
-        If Button22.Text <> "00:00:00" Then
-            Button22.Text = "00:00:00"
-            Button22.Tag = 0
+        If cue.Text <> "00:00:00" Then
+            cue.Text = "00:00:00"
+            cue.Tag = 0
         End If
 
 
     End Sub
 
-    'Menu item to set current play position as start position of player 1
+    'Menu item to set current play position as start position of the player whose cue button was right clicked
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+        Dim cue As Control = Button22
+        Dim deck As AxWMPLib.AxWindowsMediaPlayer = deck1
+        If setcuemenu_p1.SourceControl Is Button23 Then
+            cue = Button23
+            deck = deck2
+        End If
         ' The text uses FromSeconds, so 83.5 seconds shows "00:01:23.5000000". Tag keeps the raw
-        ' seconds, which Button22_Click_1 reads back with Val.
-        Button22.Text = TimeSpan.FromSeconds(deck1.Ctlcontrols.currentPosition).ToString
-        Button22.Tag = deck1.Ctlcontrols.currentPosition.ToString
+        ' seconds, which Button22_Click_1 and Button23_Click read back with Val.
+        cue.Text = TimeSpan.FromSeconds(deck.Ctlcontrols.currentPosition).ToString
+        cue.Tag = deck.Ctlcontrols.currentPosition.ToString
 
     End Sub
 
@@ -559,6 +567,44 @@ Partial Public Class Mainform
     ' Stop deck 2
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         stopdeck2()
+    End Sub
+
+    ' Jump to start time for deck2
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
+        deck2.Ctlcontrols.currentPosition = Val(Button23.Tag)
+        P2Progress.Value = deck2.Ctlcontrols.currentPosition
+    End Sub
+
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
+        deck2.Ctlcontrols.currentPosition = 0
+        P2Progress.Value = 0
+    End Sub
+
+    ' Pause deck2
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        ' While paused, play, stop, unload and load are disabled, as on deck 1.
+        If deck2.playState = WMPLib.WMPPlayState.wmppsPlaying Then
+            Button14.ForeColor = Color.Red
+            deck2.Ctlcontrols.pause()
+            P2StatusLabel.Text = "Paused"
+            Button37.Enabled = False
+            Button27.Enabled = False
+            Button26.Enabled = False
+            Button25.Enabled = False
+        ElseIf P2StatusLabel.Text = "Paused" Then
+            P2StatusLabel.Text = "Playing"
+            Button14.ForeColor = Color.Black
+            deck2.Ctlcontrols.play()
+            Button37.Enabled = True
+            Button27.Enabled = True
+            Button26.Enabled = True
+            Button25.Enabled = True
+        End If
+    End Sub
+
+    'Changes volume level of deck 2
+    Private Sub vol2_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vol2.Scroll
+        deck2.settings.volume = vol2.Value
     End Sub
 
     ' Load player 2

@@ -58,7 +58,11 @@ Friend Module Ui
 
     ' A new main window, started as the program starts it, with the beta notice answered.
     Public Sub ShowMain(Optional ByVal database As Boolean = False)
-        If Not database Then IO.File.Delete(Ui.Database)
+        If Not database Then
+            IO.File.Delete(Ui.Database)
+            If IO.Directory.Exists(Media) Then IO.Directory.Delete(Media, True)
+            Settings.Reset()
+        End If
         Global.RapidDj.My.MyProject.Forms.Mainform = Nothing
         Global.RapidDj.My.MyProject.Forms.Setupform = Nothing
         Answer("Rapid DJ Beta", "OK")
@@ -136,6 +140,24 @@ Friend Module Ui
         IO.File.WriteAllBytes(path, data.ToArray())
         Return path
     End Function
+
+    ' Adds a track to the playlist with Playlist > Add Manual Track(s), typing its path in the dialog.
+    Public Sub AddTrack(ByVal path As String)
+        Answer("Open", "Open", path)
+        Main.AddManualTrackToolStripMenuItem.PerformClick()
+    End Sub
+
+    ' Moves a slider as a user's drag does: the value changes, then Scroll is raised.
+    Public Sub Slide(ByVal slider As TrackBar, ByVal value As Integer)
+        slider.Value = value
+        GetType(TrackBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(slider, {EventArgs.Empty})
+    End Sub
+
+    ' Right-clicks a control: it gets the message that a right click sends, which opens its menu.
+    Public Sub RightClick(ByVal target As Control)
+        Dim message As Message = Message.Create(target.Handle, &H7B, target.Handle, IntPtr.Zero)
+        GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {message})
+    End Sub
 
     ' Runs Setup from the menu: adds the test media folder and creates the media database.
     Public Sub MakeDatabase()
