@@ -250,7 +250,7 @@ Partial Public Class Mainform
     Private Sub AddManualTrackToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddManualTrackToolStripMenuItem.Click
         Dim dialog As OpenFileDialog = New OpenFileDialog
         dialog.Multiselect = True
-        dialog.Filter = "Mp3 Files|*.mp3|Wma Files|*.Wma|Wav Files|*.Wma"
+        dialog.Filter = "Mp3 Files|*.mp3|Wma Files|*.Wma|Wav Files|*.wav"
         If (dialog.ShowDialog() = DialogResult.OK) Then
             Dim v2 As New UltraID3
             Dim singletrack As String

@@ -8,6 +8,7 @@ Imports System.Reflection
 Friend Module Ui
     Private host As Control
     Private ReadOnly answers As New List(Of Timer)
+    Private ReadOnly failures As New List(Of Exception)
     ' The message or title of each dialog answered
     Public ReadOnly Seen As New List(Of String)
     Public ReadOnly Media As String = IO.Path.Combine(IO.Path.GetTempPath(), "rapiddj-tests")
@@ -40,19 +41,30 @@ Friend Module Ui
             ready.WaitOne()
         End If
         Dim failure As Exception = Nothing
-        host.Invoke(New MethodInvoker(Sub()
-                                          Try
-                                              Seen.Clear()
-                                              body()
-                                          Catch ex As Exception
-                                              failure = ex
-                                          Finally
-                                              For Each t As Timer In answers
-                                                  t.Dispose()
-                                              Next
-                                              answers.Clear()
-                                          End Try
-                                      End Sub))
+        Dim finished = host.BeginInvoke(New MethodInvoker(Sub()
+                                                               Try
+                                                                   Seen.Clear()
+                                                                   failures.Clear()
+                                                                   body()
+                                                                   If failures.Count > 0 Then failure = failures(0)
+                                                               Catch ex As Exception
+                                                                   failure = ex
+                                                               Finally
+                                                                   For Each t As Timer In answers
+                                                                       t.Dispose()
+                                                                   Next
+                                                                   answers.Clear()
+                                                               End Try
+                                                           End Sub))
+        ' A dialog left open holds the test: it is closed and the test fails.
+        While Not finished.AsyncWaitHandle.WaitOne(60000)
+            host.BeginInvoke(New MethodInvoker(Sub()
+                                                   failure = New TimeoutException("A dialog was left open: " & String.Join(", ", Seen))
+                                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(d) d.Modal).ToList()
+                                                       f.Close()
+                                                   Next
+                                               End Sub))
+        End While
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
@@ -61,6 +73,7 @@ Friend Module Ui
         If Not database Then
             IO.File.Delete(Ui.Database)
             If IO.Directory.Exists(Media) Then IO.Directory.Delete(Media, True)
+            IO.Directory.CreateDirectory(Media)
             Settings.Reset()
         End If
         Global.RapidDj.My.MyProject.Forms.Mainform = Nothing
@@ -80,7 +93,12 @@ Friend Module Ui
                                answers.Remove(t)
                                Dim message As FieldInfo = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                Seen.Add(If(message Is Nothing, dialog.Text, CStr(message?.GetValue(dialog))))
-                               act(dialog)
+                               Try
+                                   act(dialog)
+                               Catch ex As Exception
+                                   failures.Add(ex)
+                                   dialog.Close()
+                               End Try
                            End Sub
         answers.Add(t)
         t.Start()
