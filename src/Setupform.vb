@@ -39,8 +39,4 @@ Public Class Setupform
         createmediafile(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData & "\mediafile.rdj")
         readmediafiles()
     End Sub
-
-    Private Sub Setupform_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        My.Settings.Save()
-    End Sub
 End Class

@@ -5,6 +5,24 @@ Public Class PlaylistTests
         Return Main.Playlist.Items(index).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text).ToArray()
     End Function
 
+    Private Shared Function Names() As String()
+        Return Main.Playlist.Items.Cast(Of ListViewItem)().Select(Function(r) r.Text).ToArray()
+    End Function
+
+    Private Shared Sub Pick(ByVal name As String)
+        Main.Playlist.SelectedItems.Clear()
+        Main.Playlist.Items.Cast(Of ListViewItem)().First(Function(r) r.Text = name).Selected = True
+    End Sub
+
+    ' Writes an M3U playlist and loads it with Playlist > Load Playlist, answering the question to
+    ' clear first when one is given.
+    Private Shared Sub LoadPlaylist(ByVal m3u As String, ByVal lines As String(), Optional ByVal clear As String = Nothing)
+        IO.File.WriteAllLines(m3u, lines)
+        Answer(Nothing, "Open", m3u)
+        If clear IsNot Nothing Then Answer("Clear List", clear)
+        Main.LoadPlaylistToolStripMenuItem.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub AddManualTrackWavFilterListsWavFilesAndAddsTheirRow()
         Ui.Run(Sub()
@@ -41,6 +59,123 @@ Public Class PlaylistTests
                    Main.AddManualTrackToolStripMenuItem.PerformClick()
                    Assert.Equal({"drum loop.wav"}, listed)
                    Assert.Equal({"DRUM LOOP.WAV", "", "00:00:12", wav}, Row(0))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddRandomTracksAddsTheCountAskedFromTheDatabase()
+        Ui.Run(Sub()
+                   ShowMain()
+                   Dim paths As String() = {Mp3("one.mp3", 5), Mp3("two.mp3", 5)}
+                   MakeDatabase()
+                   Answer(Nothing, "OK", "2")
+                   Main.AddRandomTracksToolStripMenuItem.PerformClick()
+                   Assert.Equal(2, Main.Playlist.Items.Count)
+                   For i As Integer = 0 To 1
+                       Assert.Contains(Row(i)(3), paths)
+                       Assert.Equal({IO.Path.GetFileNameWithoutExtension(Row(i)(3)), "", "00:00:05"}, Row(i).Take(3))
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddRandomTracksRefusesTextZeroOverAHundredAndMoreThanTheDatabaseHolds()
+        Ui.Run(Sub()
+                   ShowMain()
+                   Mp3("one.mp3", 5)
+                   Mp3("two.mp3", 5)
+                   MakeDatabase()
+                   For Each refusal In {({"abc", "Must Only enter Numbers 1-100 "}),
+                                         ({"0", "Must Enter A Value more then 1"}),
+                                        ({"101", "No more then 100 tracks allowed at one time"}),
+                                        ({"256", "Must Only enter Numbers 1-100 "}),
+                                        ({"3", "2 Files In The Database" & Chr(13) & "please Add more files to database"})}
+                       Answer(Nothing, "OK", refusal(0))
+                       Answer(Nothing, "OK")
+                       Main.AddRandomTracksToolStripMenuItem.PerformClick()
+                       Assert.Equal(refusal(1), Seen.Last())
+                   Next
+                   Assert.Equal(0, Main.Playlist.Items.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PlaylistRowsMoveTakeNotesAndAreRemovedAndCleared()
+        Ui.Run(Sub()
+                   ShowMain()
+                   AddTracks(5, "a", "b", "c", "d")
+                   Pick("C")
+                   Main.Button15.PerformClick()
+                   Assert.Equal({"A", "C", "B", "D"}, Names())
+                   Pick("C")
+                   Main.Button16.PerformClick()
+                   Assert.Equal({"A", "B", "C", "D"}, Names())
+                   Pick("C")
+                   Main.Button9.PerformClick()
+                   Assert.Equal({"C", "A", "B", "D"}, Names())
+                   Pick("C")
+                   Main.Button17.PerformClick()
+                   Assert.Equal({"A", "B", "D", "C"}, Names())
+                   Pick("B")
+                   Answer(Nothing, "OK", "intro")
+                   Main.AddNoteToTrackToolStripMenuItem.PerformClick()
+                   Assert.Equal("INTRO", Row(1)(1))
+                   Assert.Equal(Color.Blue, Main.Playlist.Items(1).ForeColor)
+                   Pick("D")
+                   Main.Button18.PerformClick()
+                   Assert.Equal({"A", "B", "C"}, Names())
+                   Answer(Nothing, "No")
+                   Main.ClearPlaylistToolStripMenuItem.PerformClick()
+                   Assert.Equal(3, Main.Playlist.Items.Count)
+                   Answer(Nothing, "Yes")
+                   Main.ClearPlaylistToolStripMenuItem.PerformClick()
+                   Assert.Equal(0, Main.Playlist.Items.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SavedPlaylistLoadsBackItsTracks()
+        Ui.Run(Sub()
+                   ShowMain()
+                   Dim paths As String() = AddTracks(5, "a", "b")
+                   Dim m3u As String = IO.Path.Combine(Media, "list.M3U")
+                   Answer(Nothing, "Save", m3u)
+                   Main.SavePlaylistToolStripMenuItem.PerformClick()
+                   Assert.Equal({paths(0), paths(1), ""}, IO.File.ReadAllLines(m3u))
+                   Answer(Nothing, "Yes")
+                   Main.ClearPlaylistToolStripMenuItem.PerformClick()
+                   Answer(Nothing, "Open", m3u)
+                   Main.LoadPlaylistToolStripMenuItem.PerformClick()
+                   Assert.Equal({"a", "", "00:00:05", paths(0)}, Row(0))
+                   Assert.Equal({"b", "", "00:00:05", paths(1)}, Row(1))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LoadPlaylistSkipsBlankLinesAndAsksToClearOnlyAFullPlaylist()
+        Ui.Run(Sub()
+                   ShowMain()
+                   Dim m3u As String = IO.Path.Combine(Media, "list.M3U")
+                   Dim lines As String() = {Mp3("a.mp3", 5), "", Mp3("b.mp3", 5), ""}
+                   LoadPlaylist(m3u, lines)
+                   Assert.Equal({"a", "b"}, Names())
+                   Assert.DoesNotContain("Clear Playlist before load?", Seen)
+                   LoadPlaylist(m3u, lines, "No")
+                   Assert.Equal("Clear Playlist before load?", Seen.Last())
+                   Assert.Equal({"a", "b", "a", "b"}, Names())
+                   LoadPlaylist(m3u, lines, "Yes")
+                   Assert.Equal({"a", "b"}, Names())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OpenFileLocationHandsTheRowsFolderToTheShell()
+        Ui.Run(Sub()
+                   ShowMain()
+                   AddTracks(5, "a")
+                   Pick("A")
+                   ' There is no file manager on this machine, so the shell refuses the folder.
+                   Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Main.ToolStripMenuItem1.PerformClick())
                End Sub)
     End Sub
 End Class
