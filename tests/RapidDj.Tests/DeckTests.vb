@@ -67,15 +67,15 @@ Public Class DeckTests
         Ui.Run(Sub()
                    ShowMain()
                    Settings.flashperc = "50%"
-                   AddTracks(20, "first")
+                   AddTracks(60, "first")
                    Main.Button4.PerformClick()
                    Main.Button1.PerformClick()
                    Dim clock = Diagnostics.Stopwatch.StartNew()
                    WaitFor(Function() clock.ElapsedMilliseconds > 1500)
                    Assert.Equal(Color.Black, Main.P1CdownLabel.ForeColor)
                    Slide(Main.trackbar2, Main.trackbar2.Maximum * 6 \ 10)
-                   WaitFor(Function() Main.P1CdownLabel.ForeColor = Color.SlateBlue)
-                   WaitFor(Function() Main.P1CdownLabel.ForeColor = Color.Black)
+                   WaitFor(Function() Main.P1CdownLabel.ForeColor = Color.SlateBlue, 3)
+                   WaitFor(Function() Main.P1CdownLabel.ForeColor = Color.Black, 3)
                End Sub)
     End Sub
 

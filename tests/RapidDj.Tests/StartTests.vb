@@ -11,6 +11,11 @@ Public Class StartTests
                    WaitFor(Function() Main.messagelabel.Text.EndsWith("Media File Not Created, Please Run Setup"), 5)
                    WaitFor(Function() Main.DateLabel.Text <> "00/00/0000")
                    Assert.Equal("Playlist Items:0", Main.playlistcountlabel.Text)
+                   ' The start shows this same default instance as the main window.
+                   Dim start = GetType(ApplicationServices.WindowsFormsApplicationBase)
+                   Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                   start.GetMethod("OnCreateMainForm", flags).Invoke(Global.RapidDj.My.MyProject.Application, Nothing)
+                   Assert.Same(Main, start.GetProperty("MainForm", flags).GetValue(Global.RapidDj.My.MyProject.Application))
                End Sub)
     End Sub
 End Class
