@@ -1,5 +1,3 @@
-Imports System.Linq
-
 Public Class PlaylistTests
     Private Shared Function Row(ByVal index As Integer) As String()
         Return Main.Playlist.Items(index).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text).ToArray()
