@@ -22,6 +22,8 @@ Module mediasearch
                     Next
                 Catch ex As UnauthorizedAccessException
                     Mainform.logmessage("Can't Add Directory/File " & ex.Message)
+                Catch ex As IO.IOException
+                    Mainform.logmessage("Can't Add Directory/File " & ex.Message)
                 End Try
             Next
         Next
@@ -50,6 +52,7 @@ Module mediasearch
             While reader.Peek >= 0
                 mediafiles.Add(reader.ReadLine)
             End While
+            reader.Close()
         Else
             Mainform.addmessage("Media File Not Created, Please Run Setup")
         End If
