@@ -91,7 +91,8 @@ Module playerfunctions
             Mainform.P1CdownLabel.Text = "--:--.--"
             Mainform.P1PosLabel.Text = "--:--.--"
             Mainform.P1progress.Value = 0
-            Mainform.p1perclabel.Text = "%0"
+            Mainform.trackbar2.Value = 0
+            Mainform.p1perclabel.Text = "0%"
 
         End If
     End Sub
@@ -218,6 +219,7 @@ Module playerfunctions
             Mainform.P2CdownLabel.Text = "--:--.--"
             Mainform.P2PosLabel.Text = "--:--.--"
             Mainform.P2Progress.Value = 0
+            Mainform.trackbar5.Value = 0
             Mainform.vol2.Value = 100
             Mainform.p2perclabel.Text = "0%"
             Mainform.P2TrackLabel.Text = "[No Track]"
@@ -238,7 +240,8 @@ Module playerfunctions
             Mainform.P2CdownLabel.Text = "--:--.--"
             Mainform.P2PosLabel.Text = "--:--.--"
             Mainform.P2Progress.Value = 0
-            Mainform.p2perclabel.Text = "%0"
+            Mainform.trackbar5.Value = 0
+            Mainform.p2perclabel.Text = "0%"
         End If
     End Sub
 End Module
