@@ -178,11 +178,15 @@ Partial Public Class Mainform
 #Region "Mainform"
 
     Private Sub Mainform_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Closing is cancelled only when No is chosen.
+        ' Closing is cancelled only when No is chosen. The playlist's paths are kept in the
+        ' settings, which are saved when the program ends.
         If MsgBox("Are you Sure You Want To Exit?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.No Then
             e.Cancel = True
-            My.Settings.playlist = Playlist
         End If
+        My.Settings.playlist = New Specialized.StringCollection
+        For Each itm As ListViewItem In Playlist.Items
+            My.Settings.playlist.Add(itm.SubItems(3).Text)
+        Next
     End Sub
 
     ' adds a message to the log

@@ -89,9 +89,9 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property playlist() As Global.System.Windows.Forms.ListView
+        Public Property playlist() As Global.System.Collections.Specialized.StringCollection
             Get
-                Return CType(Me("playlist"),Global.System.Windows.Forms.ListView)
+                Return CType(Me("playlist"),Global.System.Collections.Specialized.StringCollection)
             End Get
             Set
                 Me("playlist") = value

@@ -47,9 +47,14 @@ Public Class MenuTests
                    Main.ExitToolStripMenuItem.PerformClick()
                    Assert.Equal("Are you Sure You Want To Exit?", Seen.Last())
                    Assert.True(Main.Visible)
+                   Dim track As String = AddTracks(5, "a")(0)
                    Answer(Nothing, "Yes")
                    Main.ExitToolStripMenuItem.PerformClick()
                    Assert.False(Main.Visible)
+                   ' The settings saved at the exit keep the playlist.
+                   Settings.Save()
+                   Settings.Reload()
+                   Assert.Equal({track}, Settings.playlist.Cast(Of String)())
                End Sub)
     End Sub
 End Class
