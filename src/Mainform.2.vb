@@ -98,7 +98,7 @@ Partial Public Class Mainform
 
         'Display total playlist time
         Dim time1 As TimeSpan = TimeSpan.Parse(PlaylistTimertotal.Text)
-        Dim time2 As TimeSpan = TimeSpan.Parse(Now.ToString("hh:mm:ss"))
+        Dim time2 As TimeSpan = TimeSpan.Parse(Now.ToString("HH:mm:ss"))
         ' End time is the playlist total added to the clock reading. For example, 00:45:00 +
         ' 02:30:00 = 03:15:00.
         Dim time3 = time1 + time2
@@ -199,30 +199,32 @@ Partial Public Class Mainform
 
         For Each item In Searchlist.SelectedItems
 
-            ' The playlist row is added before the tag read. If Read throws, the row keeps only
-            ' its title with no duration, and the search row is kept.
-            Dim listIt = Playlist.Items.Add(Me.Searchlist.SelectedItems(0).Text)
+            ' The playlist row is added before the tag read. If Read throws, the row is taken
+            ' out again, the failure is logged and the search row is kept.
+            Dim listIt = Playlist.Items.Add(item.Text)
 
             Try
-                fileInfo.Read(Searchlist.SelectedItems(0).SubItems(1).Text)
+                fileInfo.Read(item.SubItems(1).Text)
 
                 ' Column layout is title, an empty column, the duration, then the file path.
                 listIt.SubItems.Add("")
                 listIt.SubItems.Add(fileInfo.Duration.ToString)
-                listIt.SubItems.Add(Me.Searchlist.SelectedItems(0).SubItems(1))
+                listIt.SubItems.Add(item.SubItems(1))
 
 
-                ' Removing the search row also drops it from SelectedItems, which is why
-                ' SelectedItems(0) is read each pass.
+                ' Removing the search row also drops it from SelectedItems; the loop goes on
+                ' through the rows selected when it began.
                 item.Remove()
             Catch ex As Exception
-
-
+                listIt.Remove()
+                converttex = converttex - 1
+                itemtotal = converttex.ToString
+                logmessage("Can't Add File " & ex.Message)
             End Try
 
         Next
         For Each itm In Playlist.Items
-            itm.Text.Replace(".mp3", "")
+            itm.Text = itm.Text.Replace(".mp3", "")
         Next
 
         Me.Cursor = Cursors.Default

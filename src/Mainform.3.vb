@@ -161,6 +161,7 @@ Partial Public Class Mainform
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         ' Column 3 holds the full path, and its folder is opened through the shell.
+        If Playlist.SelectedItems.Count = 0 Then Exit Sub
         Dim file As String = Playlist.SelectedItems.Item(0).SubItems(3).Text
         Dim result As String = Path.GetDirectoryName(file)
         Process.Start(result)
@@ -264,7 +265,14 @@ Partial Public Class Mainform
                 ' this order. The name is uppercased with ".MP3" removed, so "Song.mp3" becomes
                 ' "SONG".
                 Dim item As ListViewItem = Playlist.Items.Add(Path.GetFileName(singletrack).ToUpper.Replace(".MP3", ""))
-                v2.Read(singletrack)
+                ' A file whose tags can't be read is taken out again and logged.
+                Try
+                    v2.Read(singletrack)
+                Catch ex As Exception
+                    item.Remove()
+                    logmessage("Can't Add File " & ex.Message)
+                    Continue For
+                End Try
                 item.SubItems.Add("")
                 item.SubItems.Add(v2.Duration.ToString)
                 item.SubItems.Add(singletrack)
@@ -449,7 +457,13 @@ Partial Public Class Mainform
             Do
                 line = sr.ReadLine()
                 If line <> "" Then
-                    media.Read(line)
+                    ' A file whose tags can't be read is logged and left out.
+                    Try
+                        media.Read(line)
+                    Catch ex As Exception
+                        logmessage("Can't Add File " & ex.Message)
+                        Continue Do
+                    End Try
                     Dim item As ListViewItem = Playlist.Items.Add(Path.GetFileNameWithoutExtension(line))
                     item.SubItems.Add("")
                     item.SubItems.Add(media.Duration.ToString)
@@ -693,8 +707,8 @@ Partial Public Class Mainform
             ' switches it when a fade ends. Any other text stops both autoplay and the fade from
             ' acting.
             If ToolStripLabel1.Text = "Deck1" Then
-                ' Autoplay does nothing while the playlist is empty.
-                If Playlist.Items.Count <= 0 Then
+                ' Autoplay does nothing while the playlist is empty or the deck has no media.
+                If Playlist.Items.Count <= 0 Or deck1.currentMedia Is Nothing Then
                     Exit Sub
                 End If
                 Dim currentperc As Double
@@ -709,7 +723,7 @@ Partial Public Class Mainform
 
         If autoplayon.Checked = True Then
             If ToolStripLabel1.Text = "Deck2" Then
-                If Playlist.Items.Count <= 0 Then
+                If Playlist.Items.Count <= 0 Or deck2.currentMedia Is Nothing Then
                     Exit Sub
                 End If
                 Dim currentperc2 As Double
@@ -770,7 +784,7 @@ Partial Public Class Mainform
         ' deck 2 block does not also run in the same tick.
         current = ToolStripLabel1.Text
         If current = "Deck1" Then
-            vol1.Value = vol1.Value - 5
+            vol1.Value = Math.Max(vol1.Value - 5, 0)
             deck1.settings.volume = deck1.settings.volume - 5
 
             ' flag makes the incoming deck load and start only once per fade. It is cleared when
@@ -803,7 +817,7 @@ Partial Public Class Mainform
 
         ' fade from deck 2
         If current = "Deck2" Then
-            vol2.Value = vol2.Value - 5
+            vol2.Value = Math.Max(vol2.Value - 5, 0)
             deck2.settings.volume = deck2.settings.volume - 5
 
             If flag = False Then

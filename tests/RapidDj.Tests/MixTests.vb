@@ -17,6 +17,13 @@ Public Class MixTests
                    Assert.Equal(WMPLib.WMPPlayState.wmppsStopped, Main.deck1.playState)
                    Assert.Equal(100, Main.vol1.Value)
                    Assert.True(Main.Button30.Enabled)
+
+                   ' A fade back from a volume that is no multiple of 5 ends at 0.
+                   Slide(Main.vol2, 52)
+                   Main.Button30.PerformClick()
+                   WaitFor(Function() Main.ToolStripLabel1.Text = "Deck1")
+                   Assert.Equal("No Track Loaded", Main.P2StatusLabel.Text)
+                   Assert.Equal(100, Main.vol2.Value)
                End Sub)
     End Sub
 

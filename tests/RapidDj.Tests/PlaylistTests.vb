@@ -57,6 +57,10 @@ Public Class PlaylistTests
                    Main.AddManualTrackToolStripMenuItem.PerformClick()
                    Assert.Equal({"drum loop.wav"}, listed)
                    Assert.Equal({"DRUM LOOP.WAV", "", "00:00:12", wav}, Row(0))
+                   ' A file whose tags can't be read adds no row.
+                   Answer(Nothing, "Open", IO.Path.Combine(Media, "voice note.wma"))
+                   Main.AddManualTrackToolStripMenuItem.PerformClick()
+                   Assert.Equal(1, Main.Playlist.Items.Count)
                End Sub)
     End Sub
 
@@ -163,6 +167,10 @@ Public Class PlaylistTests
                    Assert.Equal({"a", "b", "a", "b"}, Names())
                    LoadPlaylist(m3u, lines, "Yes")
                    Assert.Equal({"a", "b"}, Names())
+                   ' A missing file is left out and the rest still load.
+                   LoadPlaylist(m3u, {IO.Path.Combine(Media, "gone.mp3"), Mp3("c.mp3", 5)}, "No")
+                   Assert.Equal({"a", "b", "c"}, Names())
+                   Assert.Equal(Cursors.Default, Main.Cursor)
                End Sub)
     End Sub
 
@@ -171,6 +179,8 @@ Public Class PlaylistTests
         Ui.Run(Sub()
                    ShowMain()
                    AddTracks(5, "a")
+                   ' With no row selected there is no folder to open.
+                   Main.ToolStripMenuItem1.PerformClick()
                    Pick("A")
                    ' There is no file manager on this machine, so the shell refuses the folder.
                    Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Main.ToolStripMenuItem1.PerformClick())

@@ -30,6 +30,16 @@ Public Class SearchTests
                    Assert.Equal({"00:00:05", "00:00:07"}, rows.Select(Function(r) r.SubItems(2).Text))
                    Assert.Equal(paths, rows.Select(Function(r) r.SubItems(3).Text))
                    Assert.Contains("Added:2 Items To Playlist", Main.Logtextbox.Text)
+
+                   ' A first row whose tags can't be read stays behind; the rows after it still move.
+                   Search(".")
+                   WaitFor(Function() Main.Searchlist.Items.Count = 2 AndAlso Main.addtoplaybtn.Enabled)
+                   Dim gone As String = Main.Searchlist.Items(0).SubItems(1).Text
+                   IO.File.Delete(gone)
+                   Main.SelectAllToolStripMenuItem.PerformClick()
+                   Main.AddSelectedItemsToolStripMenuItem.PerformClick()
+                   Assert.Equal({gone}, Main.Searchlist.Items.Cast(Of ListViewItem)().Select(Function(r) r.SubItems(1).Text))
+                   Assert.Equal(paths.Except({gone}), {Main.Playlist.Items(Main.Playlist.Items.Count - 1).SubItems(3).Text})
                End Sub)
     End Sub
 
