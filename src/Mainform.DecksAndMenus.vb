@@ -163,8 +163,8 @@ Partial Public Class Mainform
         ' Column 3 holds the full path, and its folder is opened through the shell.
         If Playlist.SelectedItems.Count = 0 Then Exit Sub
         Dim file As String = Playlist.SelectedItems.Item(0).SubItems(3).Text
-        Dim result As String = Path.GetDirectoryName(file)
-        Process.Start(result)
+        Dim folder As String = Path.GetDirectoryName(file)
+        Process.Start(folder)
     End Sub
 
     Private Sub SelectAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectAllToolStripMenuItem.Click
@@ -257,7 +257,7 @@ Partial Public Class Mainform
         dialog.Multiselect = True
         dialog.Filter = "Mp3 Files|*.mp3|Wma Files|*.Wma|Wav Files|*.wav"
         If (dialog.ShowDialog() = DialogResult.OK) Then
-            Dim v2 As New UltraID3
+            Dim trackinfo As New UltraID3
             Dim singletrack As String
             For Each singletrack In dialog.FileNames
                 ' Columns are fixed as 0 name, 1 note, 2 duration, 3 full path. calctotals,
@@ -267,14 +267,14 @@ Partial Public Class Mainform
                 Dim item As ListViewItem = Playlist.Items.Add(Path.GetFileName(singletrack).ToUpper.Replace(".MP3", ""))
                 ' A file whose tags can't be read is taken out again and logged.
                 Try
-                    v2.Read(singletrack)
+                    trackinfo.Read(singletrack)
                 Catch ex As Exception
                     item.Remove()
                     logmessage("Can't Add File " & ex.Message)
                     Continue For
                 End Try
                 item.SubItems.Add("")
-                item.SubItems.Add(v2.Duration.ToString)
+                item.SubItems.Add(trackinfo.Duration.ToString)
                 item.SubItems.Add(singletrack)
             Next
         End If
@@ -355,7 +355,7 @@ Partial Public Class Mainform
     End Sub
 
     'Changes volume level of deck 1
-    Private Sub TrackBar1_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles vol1.Scroll
+    Private Sub vol1_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles vol1.Scroll
         ' Windows Media Player volume runs from 0 to 100.
         deck1.settings.volume = vol1.Value
     End Sub
@@ -370,7 +370,7 @@ Partial Public Class Mainform
         searchformedia()
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles autoplaybtn.Click
+    Private Sub autoplaybtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles autoplaybtn.Click
     End Sub
 
     Private Sub autoplayon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles autoplayon.Click
@@ -787,15 +787,15 @@ Partial Public Class Mainform
             vol1.Value = Math.Max(vol1.Value - 5, 0)
             deck1.settings.volume = deck1.settings.volume - 5
 
-            ' flag makes the incoming deck load and start only once per fade. It is cleared when
-            ' the fade ends so the next fade can start it again.
-            If flag = False Then
+            ' nextdeckstarted makes the incoming deck load and start only once per fade. It is
+            ' cleared when the fade ends so the next fade can start it again.
+            If nextdeckstarted = False Then
                 ' Starting from 100 in steps of 5, the slider reaches 25 on the 15th tick, which
                 ' starts deck 2. It reaches 0 on the 20th tick, which ends the fade.
                 If vol1.Value <= 25 Then
                     loadplayer2()
                     playdeck2()
-                    flag = True
+                    nextdeckstarted = True
                 End If
             End If
 
@@ -810,7 +810,7 @@ Partial Public Class Mainform
                 stopdeck1()
                 unloaddeck1()
                 ToolStripLabel1.Text = "Deck2"
-                flag = False
+                nextdeckstarted = False
             End If
 
         End If
@@ -820,12 +820,12 @@ Partial Public Class Mainform
             vol2.Value = Math.Max(vol2.Value - 5, 0)
             deck2.settings.volume = deck2.settings.volume - 5
 
-            If flag = False Then
+            If nextdeckstarted = False Then
                 If vol2.Value <= 25 Then
                     loadplayer1()
                     playdeck1()
 
-                    flag = True
+                    nextdeckstarted = True
                 End If
             End If
 
@@ -837,7 +837,7 @@ Partial Public Class Mainform
                 stopdeck2()
                 unloaddeck2()
                 ToolStripLabel1.Text = "Deck1"
-                flag = False
+                nextdeckstarted = False
             End If
 
         End If

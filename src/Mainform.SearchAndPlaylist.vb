@@ -48,7 +48,7 @@ Partial Public Class Mainform
         ' Both lists are cleared before the prompt, so cancelling or entering nothing still leaves
         ' them empty.
         lstfilesfound.Clear()
-        location.Clear()
+        locationsfound.Clear()
 
         searchfile = InputBox("Search For File(s):, To search for all files just enter a full stop", "Search", My.Settings.lastsearch)
         If searchfile.Length = 0 Then Exit Sub
@@ -97,13 +97,13 @@ Partial Public Class Mainform
         calctotals() ' Calculate total playlist time
 
         'Display total playlist time
-        Dim time1 As TimeSpan = TimeSpan.Parse(PlaylistTimertotal.Text)
-        Dim time2 As TimeSpan = TimeSpan.Parse(Now.ToString("HH:mm:ss"))
+        Dim playlisttotal As TimeSpan = TimeSpan.Parse(PlaylistTimertotal.Text)
+        Dim clocktime As TimeSpan = TimeSpan.Parse(Now.ToString("HH:mm:ss"))
         ' End time is the playlist total added to the clock reading. For example, 00:45:00 +
         ' 02:30:00 = 03:15:00.
-        Dim time3 = time1 + time2
+        Dim finishtime = playlisttotal + clocktime
         ' Cuts ":ss" from "hh:mm:ss" and leaves "hh:mm".
-        playtimelabel.Text = time3.ToString().Remove(5, 3) 'Display playlist total time 
+        playtimelabel.Text = finishtime.ToString().Remove(5, 3) 'Display playlist total time 
         '===============================================================
         'track labels scroll animation
         If Setupform.scrolltxtbox.Checked = True Then
@@ -174,7 +174,7 @@ Partial Public Class Mainform
     End Sub
 
 
-    Private Sub Button14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addtoplaybtn.Click
+    Private Sub addtoplaybtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addtoplaybtn.Click
         addmedia()
     End Sub
 
@@ -194,8 +194,8 @@ Partial Public Class Mainform
         Dim item As ListViewItem
         Dim itm As ListViewItem
 
-        Dim converttex As Integer = Searchlist.SelectedItems.Count
-        Dim itemtotal As String = converttex.ToString
+        Dim addedcount As Integer = Searchlist.SelectedItems.Count
+        Dim itemtotal As String = addedcount.ToString
 
         For Each item In Searchlist.SelectedItems
 
@@ -217,8 +217,8 @@ Partial Public Class Mainform
                 item.Remove()
             Catch ex As Exception
                 listIt.Remove()
-                converttex = converttex - 1
-                itemtotal = converttex.ToString
+                addedcount = addedcount - 1
+                itemtotal = addedcount.ToString
                 logmessage("Can't Add File " & ex.Message)
             End Try
 

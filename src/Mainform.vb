@@ -54,7 +54,7 @@ Partial Public Class Mainform
     ''' </summary>
     Dim searchfile As String
     Dim lstfilesfound As New List(Of String)
-    Dim location As New List(Of String)
+    Dim locationsfound As New List(Of String)
     Dim wb As String
     ''' <summary>
     ''' ArrayList stores Object, so nothing added here is type checked, and each read needs a cast
@@ -62,7 +62,7 @@ Partial Public Class Mainform
     ''' </summary>
     Dim queue As New ArrayList
     Dim queuehistory As New List(Of String)
-    Dim flag As Boolean = False
+    Dim nextdeckstarted As Boolean = False
 
     ''' <summary>
     ''' Field initializers run before this body, so the lists declared below already exist when

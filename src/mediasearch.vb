@@ -81,11 +81,11 @@ Module mediasearch
             Exit Sub
         End If
         For i As Integer = 1 To tracks
-            Dim amount As Integer
+            Dim index As Integer
             Randomize()
             ' Gives an index from 0 to Count-1. For example, with Count 50 and Rnd 0.999, the
             ' index is 49. Each draw is independent, so a track can be added twice.
-            amount = Int(Rnd() * mediafiles.Count)
+            index = Int(Rnd() * mediafiles.Count)
             ' Runs before any row is added, so an empty list or a request larger than the list
             ' adds nothing. This also keeps mediafiles(0) from being read on an empty list.
             If tracks > mediafiles.Count Then
@@ -98,20 +98,20 @@ Module mediasearch
             Try
                 ' Any tag read failure ends the whole loop, and rows already added stay in the
                 ' playlist.
-                trackinfo.Read(mediafiles(amount))
+                trackinfo.Read(mediafiles(index))
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
                 Exit Sub
             End Try
             ' The columns are name, a blank, the duration, then the full path.
-            With Mainform.Playlist.Items.Add(IO.Path.GetFileNameWithoutExtension(mediafiles(amount)))
+            With Mainform.Playlist.Items.Add(IO.Path.GetFileNameWithoutExtension(mediafiles(index)))
                 .SubItems.Add("")
                 If My.Settings.randtrackdur = True Then
                     .SubItems.Add(trackinfo.Duration.ToString)
                 Else
                     .SubItems.Add("00:00:00")
                 End If
-                .SubItems.Add(mediafiles(amount))
+                .SubItems.Add(mediafiles(index))
             End With
         Next
         Cursor.Current = Cursors.Default

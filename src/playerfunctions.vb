@@ -18,7 +18,7 @@ Module playerfunctions
         End If
     End Sub
     Public Sub loadplayer1()
-        Dim i As String = ""
+        Dim track As String = ""
         Dim ultraid3v2 As UltraID3
         Dim t As Control
         ' Loading is refused while this deck is playing, so a playing track is never replaced. An
@@ -30,17 +30,17 @@ Module playerfunctions
 
                 ' The playlist works as a queue: the path in the fourth column of the front item
                 ' is read first, then that item is removed, so each entry is loaded once.
-                i = Mainform.Playlist.Items.Item(0).SubItems.Item(3).Text
+                track = Mainform.Playlist.Items.Item(0).SubItems.Item(3).Text
                 Mainform.Playlist.Items.Remove(Mainform.Playlist.Items.Item(0))
 
-                Mainform.logmessage("Loaded " + i + " Track To Deck 1")
-                Mainform.addmessage("Track " + System.IO.Path.GetFileNameWithoutExtension(i) + " Loaded To Deck 1")
+                Mainform.logmessage("Loaded " + track + " Track To Deck 1")
+                Mainform.addmessage("Track " + System.IO.Path.GetFileNameWithoutExtension(track) + " Loaded To Deck 1")
             End If
             ' With autoStart off, setting the URL below only loads the track. Playback starts only
             ' from playdeck1.
             Mainform.deck1.settings.autoStart = False
             Mainform.deck1.settings.volume = 100
-            Mainform.deck1.URL = i
+            Mainform.deck1.URL = track
 
             ' Keeps the volume slider in step with the player volume set above.
             Mainform.vol1.Value = 100
@@ -54,7 +54,7 @@ Module playerfunctions
             ' A tag read failure only shows a message. Loading still completes, and the labels
             ' below are filled regardless.
             Try
-                ultraid3v2.Read(i)
+                ultraid3v2.Read(track)
 
             Catch ex As Exception
                 MessageBox.Show("There was an error reading Tag Information For Track", "Error", _
@@ -63,7 +63,7 @@ Module playerfunctions
             ' An empty title falls back to the file name with a "(No Tag Data)" marker. Otherwise
             ' the label reads "Artist - Title...".
             If ultraid3v2.Title = "" Then
-                Mainform.P1Tracklabel.Text = System.IO.Path.GetFileName(i) + " (No Tag Data) "
+                Mainform.P1Tracklabel.Text = System.IO.Path.GetFileName(track) + " (No Tag Data) "
             Else
                 Mainform.P1Tracklabel.Text = ultraid3v2.Artist + " - " + ultraid3v2.Title + "...  "
 
@@ -147,7 +147,7 @@ Module playerfunctions
     ''' Same steps as loadplayer1, applied to deck 2 and its controls.
     ''' </summary>
     Public Sub loadplayer2()
-        Dim i As String = ""
+        Dim track As String = ""
         Dim ultraid3v2 As UltraID3
         Dim t As Control
         If Mainform.deck2.playState = WMPPlayState.wmppsPlaying Or Mainform.Playlist.Items.Count = 0 Then
@@ -155,16 +155,16 @@ Module playerfunctions
         Else
             If Mainform.Playlist.Items.Count > 0 Then
 
-                i = Mainform.Playlist.Items.Item(0).SubItems.Item(3).Text
+                track = Mainform.Playlist.Items.Item(0).SubItems.Item(3).Text
                 Mainform.Playlist.Items.Remove(Mainform.Playlist.Items.Item(0))
 
-                Mainform.logmessage("Loaded " + i + " Track To Deck 2")
-                Mainform.addmessage("Track " + System.IO.Path.GetFileNameWithoutExtension(i) + " Loaded To Deck 2")
+                Mainform.logmessage("Loaded " + track + " Track To Deck 2")
+                Mainform.addmessage("Track " + System.IO.Path.GetFileNameWithoutExtension(track) + " Loaded To Deck 2")
             End If
 
             Mainform.deck2.settings.autoStart = False
             Mainform.deck2.settings.volume = 100
-            Mainform.deck2.URL = i
+            Mainform.deck2.URL = track
 
             Mainform.vol2.Value = 100
 
@@ -174,7 +174,7 @@ Module playerfunctions
 
             ultraid3v2 = New UltraID3
             Try
-                ultraid3v2.Read(i)
+                ultraid3v2.Read(track)
 
             Catch ex As Exception
                 MessageBox.Show("Error Reading Tag Information For Track", "Error", _
@@ -182,7 +182,7 @@ Module playerfunctions
             End Try
 
             If ultraid3v2.Title = "" Then
-                Mainform.P2TrackLabel.Text = System.IO.Path.GetFileName(i) + " (No Tag Data) "
+                Mainform.P2TrackLabel.Text = System.IO.Path.GetFileName(track) + " (No Tag Data) "
             Else
                 Mainform.P2TrackLabel.Text = ultraid3v2.Artist + " - " + ultraid3v2.Title + "...  "
 
