@@ -18,7 +18,7 @@ Partial Public Class Mainform
         If Playlist.Items.Count > 0 Then
             Try
 
-                Dim lvi As ListViewItem = CType(Playlist.SelectedItems(0), ListViewItem)
+                Dim lvi As ListViewItem = Playlist.SelectedItems(0)
                 ' The index is taken before removal. With 5 items it is 4, and after Remove 4
                 ' items remain, so Insert at 4 appends. If nothing is selected, SelectedItems(0)
                 ' throws and the catch leaves the list unchanged.
@@ -91,7 +91,7 @@ Partial Public Class Mainform
 
             ' Val reads the leading number of the setting, so "80%" gives 80. Text with no leading
             ' number gives 0.
-            flashperc = Val(My.Settings.flashperc).ToString.Replace("%", "")
+            flashperc = Val(My.Settings.flashperc)
             ' This is the played percentage, rounded up. For example, 90 of 200 gives 45, and 199
             ' of 200 gives 100, which ends the flashing.
             currentperc = Math.Ceiling(P1progress.Value / P1progress.Maximum * 100)
@@ -115,7 +115,7 @@ Partial Public Class Mainform
         'Player 2
         If deck2.URL <> "" Then
 
-            flashperc = Val(My.Settings.flashperc).ToString.Replace("%", "")
+            flashperc = Val(My.Settings.flashperc)
             currentperc = Math.Ceiling(P2Progress.Value / P2Progress.Maximum * 100)
             If currentperc >= flashperc And currentperc < 100 Then
                 If P2CdownLabel.ForeColor = Color.Black Then
@@ -319,18 +319,11 @@ Partial Public Class Mainform
                 ' of the result show the track's minutes and seconds. For example, 215.5 seconds
                 ' gives "03:35:30", read as 3 min 35 s. Splitting on "." drops any fraction after
                 ' the last field.
-                Dim Ts As TimeSpan = TimeSpan.FromMinutes(remaining)
-                Dim Str As String = Ts.ToString()
-                Dim substrings As String() = Str.Split("."c)
-                P1CdownLabel.Text = substrings(0)
+                P1CdownLabel.Text = TimeSpan.FromMinutes(remaining).ToString().Split("."c)(0)
 
-                Dim curposition As Double = deck1.Ctlcontrols.currentPosition
                 ' The position uses the same seconds-as-minutes reading, so 62 seconds shows
                 ' "01:02:00".
-                Dim Ts2 As TimeSpan = TimeSpan.FromMinutes(curposition)
-                Dim Str2 As String = Ts2.ToString()
-                Dim substrings2 As String() = Str2.ToString().Split("."c)
-                P1PosLabel.Text = substrings2(0)
+                P1PosLabel.Text = TimeSpan.FromMinutes(deck1.Ctlcontrols.currentPosition).ToString().Split("."c)(0)
             End If
         Catch ex As Exception
         End Try
@@ -407,7 +400,6 @@ Partial Public Class Mainform
 
     ' Playlist functions
     Public Sub saveplaylist()
-        Dim line As String = ""
         Dim sfd As New SaveFileDialog
         With sfd
             .Filter = "M3U File|*.M3U"
@@ -514,8 +506,6 @@ Partial Public Class Mainform
 
     ' Pause deck1
     Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
-        Dim vorstat As String
-        vorstat = P1StatusLabel.Text
         ' While paused, play, stop, unload and load are disabled, so the deck can only be resumed
         ' through this button.
         If deck1.playState = WMPLib.WMPPlayState.wmppsPlaying Then
@@ -650,16 +640,9 @@ Partial Public Class Mainform
                     Dim remaining2 As Double = deck2.currentMedia.duration - deck2.Ctlcontrols.currentPosition
                     ' Deck 2 uses the same seconds-as-minutes reading as deck 1, so 215.5 seconds
                     ' shows "03:35:30".
-                    Dim Ts As TimeSpan = TimeSpan.FromMinutes(remaining2)
-                    Dim Str As String = Ts.ToString()
-                    Dim substrings As String() = Str.Split("."c)
-                    P2CdownLabel.Text = substrings(0)
+                    P2CdownLabel.Text = TimeSpan.FromMinutes(remaining2).ToString().Split("."c)(0)
 
-                    Dim curposition2 As Double = deck2.Ctlcontrols.currentPosition
-                    Dim Ts2 As TimeSpan = TimeSpan.FromMinutes(curposition2)
-                    Dim Str2 As String = Ts2.ToString()
-                    Dim substrings2 As String() = Str2.ToString().Split("."c)
-                    P2PosLabel.Text = substrings2(0)
+                    P2PosLabel.Text = TimeSpan.FromMinutes(deck2.Ctlcontrols.currentPosition).ToString().Split("."c)(0)
 
                 End If
             End If
@@ -729,9 +712,7 @@ Partial Public Class Mainform
                 Dim currentperc2 As Double
                 currentperc2 = Math.Ceiling((deck2.Ctlcontrols.currentPosition / deck2.currentMedia.duration) * 100)
                 If currentperc2 >= perctorun Then
-                    If currentperc2 >= perctorun Then
-                        fadeplayer.Enabled = True
-                    End If
+                    fadeplayer.Enabled = True
                 End If
             End If
         End If
@@ -761,7 +742,7 @@ Partial Public Class Mainform
             If deck1.currentMedia.duration <> 0 Then
                 ' The slider fraction is mapped onto the duration. For example, 50 of a maximum of
                 ' 200 on a 180 second track seeks to 45 seconds.
-                Dim progress As Double = CDbl(trackbar2.Value) / CDbl(trackbar2.Maximum)
+                Dim progress As Double = trackbar2.Value / trackbar2.Maximum
                 deck1.Ctlcontrols.currentPosition = deck1.currentMedia.duration * progress
             Else
                 ' With a zero duration there is nothing to seek, so the slider returns to the

@@ -195,7 +195,6 @@ Partial Public Class Mainform
         Dim itm As ListViewItem
 
         Dim addedcount As Integer = Searchlist.SelectedItems.Count
-        Dim itemtotal As String = addedcount.ToString
 
         For Each item In Searchlist.SelectedItems
 
@@ -218,7 +217,6 @@ Partial Public Class Mainform
             Catch ex As Exception
                 listIt.Remove()
                 addedcount = addedcount - 1
-                itemtotal = addedcount.ToString
                 logmessage("Can't Add File " & ex.Message)
             End Try
 
@@ -228,7 +226,7 @@ Partial Public Class Mainform
         Next
 
         Me.Cursor = Cursors.Default
-        logmessage("Added:" & itemtotal & " Items To Playlist")
+        logmessage("Added:" & addedcount & " Items To Playlist")
     End Sub
 
     Private Sub Mainform_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -317,7 +315,7 @@ Partial Public Class Mainform
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         If Me.Playlist.Items.Count > 0 Then
             Try
-                Dim itm As ListViewItem, myIdx As Integer, newIdx As Integer
+                Dim itm As ListViewItem
                 itm = Me.Playlist.SelectedItems(0)
                 itm.Remove()
                 ' Moves the selected row to the top, making it the next track shown.

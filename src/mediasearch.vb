@@ -7,7 +7,6 @@ Module mediasearch
         For Each item As String In Setupform.mediafolders.Items
             folders.Add(item)
         Next
-        Dim listfiles As New List(Of String)
         Dim searchfiles As New List(Of String)
         Dim filetypes() As String = {"*.wav", "*.wma", "*.ogg", "*.snd", "*.mid", "*.wmv", "*.mp3"}
         For Each filetype In filetypes
